@@ -44,6 +44,7 @@ Public Class TdsServer
 
     Private Sub Serve(client As TcpClient)
         Using client
+            client.NoDelay = True
             Dim stream = client.GetStream()
             Try
                 Do
