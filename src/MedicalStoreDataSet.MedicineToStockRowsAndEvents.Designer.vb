@@ -4,33 +4,33 @@ Option Explicit On
 Partial Public Class MedicalStoreDataSet
     Inherits Global.System.Data.DataSet
     
-    Public delegate Sub CashSaleRowChangeEventHandler(ByVal sender As Object, ByVal e As CashSaleRowChangeEvent)
+    Public Delegate Sub CashSaleRowChangeEventHandler(ByVal sender As Object, ByVal e As CashSaleRowChangeEvent)
     
-    Public delegate Sub CategoryRowChangeEventHandler(ByVal sender As Object, ByVal e As CategoryRowChangeEvent)
+    Public Delegate Sub CategoryRowChangeEventHandler(ByVal sender As Object, ByVal e As CategoryRowChangeEvent)
     
-    Public delegate Sub CompanyRowChangeEventHandler(ByVal sender As Object, ByVal e As CompanyRowChangeEvent)
+    Public Delegate Sub CompanyRowChangeEventHandler(ByVal sender As Object, ByVal e As CompanyRowChangeEvent)
     
-    Public delegate Sub CreditSaleRowChangeEventHandler(ByVal sender As Object, ByVal e As CreditSaleRowChangeEvent)
+    Public Delegate Sub CreditSaleRowChangeEventHandler(ByVal sender As Object, ByVal e As CreditSaleRowChangeEvent)
     
-    Public delegate Sub CustomerRowChangeEventHandler(ByVal sender As Object, ByVal e As CustomerRowChangeEvent)
+    Public Delegate Sub CustomerRowChangeEventHandler(ByVal sender As Object, ByVal e As CustomerRowChangeEvent)
     
-    Public delegate Sub DesignationRowChangeEventHandler(ByVal sender As Object, ByVal e As DesignationRowChangeEvent)
+    Public Delegate Sub DesignationRowChangeEventHandler(ByVal sender As Object, ByVal e As DesignationRowChangeEvent)
     
-    Public delegate Sub EmployeeRowChangeEventHandler(ByVal sender As Object, ByVal e As EmployeeRowChangeEvent)
+    Public Delegate Sub EmployeeRowChangeEventHandler(ByVal sender As Object, ByVal e As EmployeeRowChangeEvent)
     
-    Public delegate Sub MedicineRowChangeEventHandler(ByVal sender As Object, ByVal e As MedicineRowChangeEvent)
+    Public Delegate Sub MedicineRowChangeEventHandler(ByVal sender As Object, ByVal e As MedicineRowChangeEvent)
     
-    Public delegate Sub OrderPassRowChangeEventHandler(ByVal sender As Object, ByVal e As OrderPassRowChangeEvent)
+    Public Delegate Sub OrderPassRowChangeEventHandler(ByVal sender As Object, ByVal e As OrderPassRowChangeEvent)
     
-    Public delegate Sub OrderPassDetailRowChangeEventHandler(ByVal sender As Object, ByVal e As OrderPassDetailRowChangeEvent)
+    Public Delegate Sub OrderPassDetailRowChangeEventHandler(ByVal sender As Object, ByVal e As OrderPassDetailRowChangeEvent)
     
-    Public delegate Sub OrderReceivedRowChangeEventHandler(ByVal sender As Object, ByVal e As OrderReceivedRowChangeEvent)
+    Public Delegate Sub OrderReceivedRowChangeEventHandler(ByVal sender As Object, ByVal e As OrderReceivedRowChangeEvent)
     
-    Public delegate Sub ReturnRowChangeEventHandler(ByVal sender As Object, ByVal e As ReturnRowChangeEvent)
+    Public Delegate Sub ReturnRowChangeEventHandler(ByVal sender As Object, ByVal e As ReturnRowChangeEvent)
     
-    Public delegate Sub StockRowChangeEventHandler(ByVal sender As Object, ByVal e As StockRowChangeEvent)
+    Public Delegate Sub StockRowChangeEventHandler(ByVal sender As Object, ByVal e As StockRowChangeEvent)
     
-    Public partial class MedicineRow
+    Partial Public Class MedicineRow
         Inherits Global.System.Data.DataRow
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -74,7 +74,7 @@ Partial Public Class MedicalStoreDataSet
     '''Represents strongly named DataRow class.
     '''</summary>
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
-    Public partial class OrderPassRow
+    Partial Public Class OrderPassRow
         Inherits Global.System.Data.DataRow
         
         Private tableOrderPass As OrderPassDataTable
@@ -119,7 +119,7 @@ Partial Public Class MedicalStoreDataSet
     '''Represents strongly named DataRow class.
     '''</summary>
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
-    Public partial class OrderPassDetailRow
+    Partial Public Class OrderPassDetailRow
         Inherits Global.System.Data.DataRow
         
         Private tableOrderPassDetail As OrderPassDetailDataTable
@@ -224,7 +224,7 @@ Partial Public Class MedicalStoreDataSet
     '''Represents strongly named DataRow class.
     '''</summary>
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
-    Public partial class OrderReceivedRow
+    Partial Public Class OrderReceivedRow
         Inherits Global.System.Data.DataRow
         
         Private tableOrderReceived As OrderReceivedDataTable
@@ -300,7 +300,7 @@ Partial Public Class MedicalStoreDataSet
     '''Represents strongly named DataRow class.
     '''</summary>
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
-    Public partial class ReturnRow
+    Partial Public Class ReturnRow
         Inherits Global.System.Data.DataRow
         
         Private tableReturn As ReturnDataTable
@@ -376,7 +376,7 @@ Partial Public Class MedicalStoreDataSet
     '''Represents strongly named DataRow class.
     '''</summary>
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
-    Public partial class StockRow
+    Partial Public Class StockRow
         Inherits Global.System.Data.DataRow
         
         Private tableStock As StockDataTable
